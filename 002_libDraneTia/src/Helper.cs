@@ -4,7 +4,6 @@ using System.Security;
 using System.Security.Principal;
 using Microsoft.Win32;
 using System.Resources;
-using manipulatewirelesspc;
 using System.Security.Cryptography;
 using libDraneTia.ResidentKioskSvc;
 using System.ServiceModel;

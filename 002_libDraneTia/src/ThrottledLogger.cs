@@ -163,6 +163,15 @@ namespace libDraneTia {
         }
 
         /// <summary>
+        /// One text to log, with when it was queued and when it leaves the LogUnique pool.
+        /// </summary>
+        internal class LogInfo {
+            public string Log;
+            public DateTime DateCreated;
+            public DateTime DateToRemove;
+        }
+
+        /// <summary>
         /// Compares LogInfos in HashSet by their log text.
         /// </summary>
         internal class LogComparer : IEqualityComparer<LogInfo> {

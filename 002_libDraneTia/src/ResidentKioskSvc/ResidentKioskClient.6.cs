@@ -1,29 +1,6 @@
 namespace libDraneTia.ResidentKioskSvc {
     /// <remarks/>
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")]
     public partial class ResidentKioskClient : System.ServiceModel.ClientBase<ResidentKiosk>, ResidentKiosk {
-        
-        /// <remarks/>
-        public event System.EventHandler<ConfirmInmateOrderVerification2CompletedEventArgs> ConfirmInmateOrderVerification2Completed;
-        
-        /// <remarks/>
-        public event System.EventHandler<StoreLoginPictureCompletedEventArgs> StoreLoginPictureCompleted;
-        
-        /// <remarks/>
-        public event System.EventHandler<GetBookDataCompletedEventArgs> GetBookDataCompleted;
-        
-        /// <remarks/>
-        public event System.EventHandler<SaveBookDataCompletedEventArgs> SaveBookDataCompleted;
-        
-        /// <remarks/>
-        public event System.EventHandler<SaveRadioStationCompletedEventArgs> SaveRadioStationCompleted;
-        
-        /// <remarks/>
-        public event System.EventHandler<GetRadioStationCompletedEventArgs> GetRadioStationCompleted;
-        
-        /// <remarks/>
-        public event System.EventHandler<System.ComponentModel.AsyncCompletedEventArgs> StoreSessionDetailCookieDataCompleted;
         
         /// <remarks/>
         public SessionDetailCookieData[] GetSessionDetailCookieData(System.Guid LoginTicket) {

@@ -1,7 +1,5 @@
 namespace libDraneTia.ResidentKioskSvc {
     /// <remarks/>
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")]
     public partial class ResidentKioskClient : System.ServiceModel.ClientBase<ResidentKiosk>, ResidentKiosk {
         private void OnRefreshDiscountedEmailsCompleted(object state) {
             if ((this.RefreshDiscountedEmailsCompleted != null)) {

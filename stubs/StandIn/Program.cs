@@ -1,0 +1,58 @@
+// Stand-in of the servers that the kiosk talks to. They are not ours: this program serves, on
+// loopback, only the operations that the project's code calls, each server on its own port,
+// and prints one line for each call it receives.
+//
+//   mono StandIn.exe [--package FILE.zip --version TARGET] [--tablet]
+//
+// --package gives an update package that waits for every kiosk until it runs at TARGET.
+// --tablet makes GetTabletSettings answer that the kiosk is a tablet with sleep enabled.
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.ServiceModel;
+using System.Threading;
+
+namespace StandIn
+{
+    public static class Program
+    {
+        public static void Main(string[] args)
+        {
+            for (int i = 0; i < args.Length; i++)
+            {
+                switch (args[i])
+                {
+                    case "--package": SoftwareUpdateServer.Package = File.ReadAllBytes(args[++i]); break;
+                    case "--version": SoftwareUpdateServer.TargetVersion = args[++i]; break;
+                    case "--tablet": SoftwareUpdateServer.Tablet = true; break;
+                }
+            }
+            Start();
+            Print("stand-in servers ready");
+            Thread.Sleep(Timeout.Infinite);
+        }
+
+        private static List<ServiceHost> hosts;
+
+        /// <summary>Opens every stand-in server once; later calls do nothing.</summary>
+        public static void Start()
+        {
+            if (hosts != null) return;
+            hosts = new List<ServiceHost>();
+            Open(typeof(SoftwareUpdateServer), typeof(ISoftwareUpdateService), new WSHttpBinding(SecurityMode.None), "http://localhost:24010/SoftwareUpdateService");
+        }
+
+        private static void Open(Type service, Type contract, System.ServiceModel.Channels.Binding binding, string address)
+        {
+            var host = new ServiceHost(service);
+            host.AddServiceEndpoint(contract, binding, address);
+            host.Open();
+            hosts.Add(host);
+        }
+
+        public static void Print(string line)
+        {
+            Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") + " " + line);
+        }
+    }
+}
