@@ -40,6 +40,7 @@ namespace StandIn
             if (hosts != null) return;
             hosts = new List<ServiceHost>();
             Open(typeof(SoftwareUpdateServer), typeof(ISoftwareUpdateService), new WSHttpBinding(SecurityMode.None), "http://localhost:24010/SoftwareUpdateService");
+            Open(typeof(ResidentKioskServer), typeof(IResidentKioskServer), new BasicHttpBinding(), "http://localhost:24012/ResidentKiosk");
         }
 
         private static void Open(Type service, Type contract, System.ServiceModel.Channels.Binding binding, string address)

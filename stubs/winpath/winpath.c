@@ -1,45 +1,81 @@
 /*
- * Stand-in for Windows' path semantics under Mono, loaded with LD_PRELOAD. MONO_IOMAP=all maps
- * backslashes only where Mono's runtime opens files (FileStream, Process.Start); File.Exists,
- * Directory.Exists, File.Delete, Directory.CreateDirectory and the like go through
- * libmono-native straight to libc and would look for a file whose name holds the backslashes.
- * This library turns every backslash in the paths of those libc calls into a slash, so that
- * C:\install\x is ./C:/install/x for them too.
+ * Stand-in for Windows' paths under Mono, loaded with LD_PRELOAD by tests/run and stubs/start.
+ * MONO_IOMAP=all maps backslashes only where Mono's runtime opens a file (FileStream):
+ *  - File.Exists, Directory.Exists, File.Delete, Directory.CreateDirectory and the like go
+ *    through libmono-native straight to libc, and would look for a name holding backslashes;
+ *  - Process.Start of C:\x\y (UseShellExecute) drops the drive letter and runs /x/y.
+ * So every backslash in a path given to libc becomes a slash (C:\install\x is ./C:/install/x,
+ * as for FileStream), and an absolute path whose first folder is missing at the root but stands
+ * in the folder WINPATH_DRIVE (the run folder's C:) is taken from there.
  */
 #define _GNU_SOURCE
+#include <dirent.h>
 #include <dlfcn.h>
 #include <fcntl.h>
+#include <limits.h>
 #include <stdarg.h>
+#include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
 #include <sys/stat.h>
-#include <dirent.h>
 #include <unistd.h>
-#include <utime.h>
-#include <sys/time.h>
+
+#define REAL(name) static __typeof__(name) *real_##name; if (!real_##name) real_##name = dlsym(RTLD_NEXT, #name)
+
+static int exists(const char *path)
+{
+    struct stat st;
+    REAL(stat);
+    return real_stat(path, &st) == 0;
+}
 
 static const char *fix(const char *path, char *buf)
 {
-    if (!path || !strchr(path, '\\') || strlen(path) >= 4096) return path;
-    char *p = strcpy(buf, path);
-    for (; *p; p++) if (*p == '\\') *p = '/';
-    return buf;
+    const char *drive = getenv("WINPATH_DRIVE");
+    if (!path || strlen(path) + (drive ? strlen(drive) : 0) >= PATH_MAX) return path;
+    if (strchr(path, '\\'))
+    {
+        char *p = strcpy(buf, path);
+        for (; *p; p++) if (*p == '\\') *p = '/';
+        path = buf;
+    }
+    if (drive && path[0] == '/')
+    {
+        char top[PATH_MAX], moved[PATH_MAX];
+        size_t n = strcspn(path + 1, "/") + 1;
+        snprintf(top, sizeof top, "%.*s", (int)n, path);
+        snprintf(moved, sizeof moved, "%s%s", drive, top);
+        if (!exists(top) && exists(moved))
+        {
+            snprintf(moved, sizeof moved, "%s%s", drive, path);
+            return strcpy(buf, moved);
+        }
+    }
+    return path;
 }
 
-#define REAL(name) static __typeof__(name) *real; if (!real) real = dlsym(RTLD_NEXT, #name)
+int stat(const char *path, struct stat *st) { char b[PATH_MAX]; REAL(stat); return real_stat(fix(path, b), st); }
+int lstat(const char *path, struct stat *st) { char b[PATH_MAX]; REAL(lstat); return real_lstat(fix(path, b), st); }
+int access(const char *path, int mode) { char b[PATH_MAX]; REAL(access); return real_access(fix(path, b), mode); }
+int unlink(const char *path) { char b[PATH_MAX]; REAL(unlink); return real_unlink(fix(path, b)); }
+int mkdir(const char *path, mode_t mode) { char b[PATH_MAX]; REAL(mkdir); return real_mkdir(fix(path, b), mode); }
+int rmdir(const char *path) { char b[PATH_MAX]; REAL(rmdir); return real_rmdir(fix(path, b)); }
+int chmod(const char *path, mode_t mode) { char b[PATH_MAX]; REAL(chmod); return real_chmod(fix(path, b), mode); }
+DIR *opendir(const char *path) { char b[PATH_MAX]; REAL(opendir); return real_opendir(fix(path, b)); }
+int rename(const char *from, const char *to) { char b[PATH_MAX], c[PATH_MAX]; REAL(rename); return real_rename(fix(from, b), fix(to, c)); }
+int execve(const char *path, char *const argv[], char *const envp[]) { char b[PATH_MAX]; REAL(execve); return real_execve(fix(path, b), argv, envp); }
 
-int stat(const char *path, struct stat *st) { char b[4096]; REAL(stat); return real(fix(path, b), st); }
-int lstat(const char *path, struct stat *st) { char b[4096]; REAL(lstat); return real(fix(path, b), st); }
-int access(const char *path, int mode) { char b[4096]; REAL(access); return real(fix(path, b), mode); }
-int unlink(const char *path) { char b[4096]; REAL(unlink); return real(fix(path, b)); }
-int mkdir(const char *path, mode_t mode) { char b[4096]; REAL(mkdir); return real(fix(path, b), mode); }
-int rmdir(const char *path) { char b[4096]; REAL(rmdir); return real(fix(path, b)); }
-DIR *opendir(const char *path) { char b[4096]; REAL(opendir); return real(fix(path, b)); }
-int chmod(const char *path, mode_t mode) { char b[4096]; REAL(chmod); return real(fix(path, b), mode); }
-int rename(const char *from, const char *to) { char b[4096], c[4096]; REAL(rename); return real(fix(from, b), fix(to, c)); }
 int open(const char *path, int flags, ...)
 {
-    char b[4096]; mode_t mode = 0; REAL(open);
-    if (flags & (O_CREAT | O_TMPFILE)) { va_list ap; va_start(ap, flags); mode = va_arg(ap, mode_t); va_end(ap); }
-    return real(fix(path, b), flags, mode);
+    char b[PATH_MAX];
+    mode_t mode = 0;
+    REAL(open);
+    if (flags & (O_CREAT | O_TMPFILE))
+    {
+        va_list ap;
+        va_start(ap, flags);
+        mode = va_arg(ap, mode_t);
+        va_end(ap);
+    }
+    return real_open(fix(path, b), flags, mode);
 }
