@@ -47,15 +47,15 @@ Module Reseter
             i += 1
         Next
 
+        Dim log4NetXmlFilePath As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "log4net.xml")
+
+        log4net.Config.XmlConfigurator.Configure(New IO.FileInfo(log4NetXmlFilePath))
+
         _Log.Info("Starting Kiosk Settings")
 
 
         Try
             Dim sProgramFold As String = My.Application.Info.DirectoryPath
-
-            Dim log4NetXmlFilePath As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "log4net.xml")
-
-            log4net.Config.XmlConfigurator.Configure(New IO.FileInfo(log4NetXmlFilePath))
 
             Dim sSystemMan As String = String.Empty
             Dim sModel As String = String.Empty

@@ -1,12 +1,15 @@
 /*
- * Stand-in for Windows' paths under Mono, loaded with LD_PRELOAD by tests/run and stubs/start.
- * MONO_IOMAP=all maps backslashes only where Mono's runtime opens a file (FileStream):
- *  - File.Exists, Directory.Exists, File.Delete, Directory.CreateDirectory and the like go
- *    through libmono-native straight to libc, and would look for a name holding backslashes;
- *  - Process.Start of C:\x\y (UseShellExecute) drops the drive letter and runs /x/y.
- * So every backslash in a path given to libc becomes a slash (C:\install\x is ./C:/install/x,
- * as for FileStream), and an absolute path whose first folder is missing at the root but stands
- * in the folder WINPATH_DRIVE (the run folder's C:) is taken from there.
+ * Stand-in for Windows' paths under Mono, loaded with LD_PRELOAD by tests/run and stubs/start
+ * in place of MONO_IOMAP. On Mono 6.8, MONO_IOMAP maps backslashes only where the runtime opens
+ * a file: File.Exists, Directory.Exists, File.Delete and the like go through libmono-native
+ * straight to libc, and Path.GetFullPath then turns the backslashes of some paths and not of
+ * others. Here:
+ *  - every backslash in a path given to libc becomes a slash: C:\install\x is ./C:/install/x;
+ *  - Process.Start of C:\x\y (UseShellExecute) drops the drive letter and runs /x/y, so an
+ *    absolute path whose first folder is missing at the root, but stands in the folder
+ *    WINPATH_DRIVE (the run folder's C:), is taken from there;
+ *  - when Mono starts a managed .exe, the child gets the .exe's path with slashes, so that its
+ *    application base is the .exe's folder.
  */
 #define _GNU_SOURCE
 #include <dirent.h>
@@ -63,7 +66,23 @@ int rmdir(const char *path) { char b[PATH_MAX]; REAL(rmdir); return real_rmdir(f
 int chmod(const char *path, mode_t mode) { char b[PATH_MAX]; REAL(chmod); return real_chmod(fix(path, b), mode); }
 DIR *opendir(const char *path) { char b[PATH_MAX]; REAL(opendir); return real_opendir(fix(path, b)); }
 int rename(const char *from, const char *to) { char b[PATH_MAX], c[PATH_MAX]; REAL(rename); return real_rename(fix(from, b), fix(to, c)); }
-int execve(const char *path, char *const argv[], char *const envp[]) { char b[PATH_MAX]; REAL(execve); return real_execve(fix(path, b), argv, envp); }
+
+int execve(const char *path, char *const argv[], char *const envp[])
+{
+    char b[PATH_MAX], c[PATH_MAX];
+    char *args[256];
+    int n = 0;
+    REAL(execve);
+    const char *name = strrchr(path, '/') ? strrchr(path, '/') + 1 : path;
+    if (strncmp(name, "mono", 4) == 0 && argv[0] && argv[1] && strchr(argv[1], '\\'))
+    {
+        for (; argv[n] && n < 255; n++) args[n] = argv[n];
+        args[n] = NULL;
+        args[1] = (char *)fix(argv[1], c);
+        argv = args;
+    }
+    return real_execve(fix(path, b), argv, envp);
+}
 
 int open(const char *path, int flags, ...)
 {

@@ -376,6 +376,158 @@ Namespace SoftwareUpdateService
         End Sub
     End Class
     
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="wsUpdateResponse", [Namespace]:="http://schemas.datacontract.org/2004/07/Services"),  _
+     System.SerializableAttribute()>  _
+    Public Class wsUpdateResponse
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+    
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private FileField() As Byte
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private MessageField As String
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private SuccessField As Boolean
+    
+        <System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property File() As Byte()
+            Get
+                Return Me.FileField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.FileField, value) <> true) Then
+                    Me.FileField = value
+                    Me.RaisePropertyChanged("File")
+                End If
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Message() As String
+            Get
+                Return Me.MessageField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.MessageField, value) <> true) Then
+                    Me.MessageField = value
+                    Me.RaisePropertyChanged("Message")
+                End If
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Success() As Boolean
+            Get
+                Return Me.SuccessField
+            End Get
+            Set
+                If (Me.SuccessField.Equals(value) <> true) Then
+                    Me.SuccessField = value
+                    Me.RaisePropertyChanged("Success")
+                End If
+            End Set
+        End Property
+    
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+     System.Runtime.Serialization.DataContractAttribute(Name:="wsUpdateGetOperationResponse", [Namespace]:="http://schemas.datacontract.org/2004/07/Services"),  _
+     System.SerializableAttribute()>  _
+    Public Class wsUpdateGetOperationResponse
+        Inherits Object
+        Implements System.Runtime.Serialization.IExtensibleDataObject, System.ComponentModel.INotifyPropertyChanged
+    
+        <System.NonSerializedAttribute()>  _
+        Private extensionDataField As System.Runtime.Serialization.ExtensionDataObject
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private MessageField As String
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private OperationField As Integer
+    
+        <System.Runtime.Serialization.OptionalFieldAttribute()>  _
+        Private SuccessField As Boolean
+    
+        <System.ComponentModel.BrowsableAttribute(false)>  _
+        Public Property ExtensionData() As System.Runtime.Serialization.ExtensionDataObject Implements System.Runtime.Serialization.IExtensibleDataObject.ExtensionData
+            Get
+                Return Me.extensionDataField
+            End Get
+            Set
+                Me.extensionDataField = value
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Message() As String
+            Get
+                Return Me.MessageField
+            End Get
+            Set
+                If (Object.ReferenceEquals(Me.MessageField, value) <> true) Then
+                    Me.MessageField = value
+                    Me.RaisePropertyChanged("Message")
+                End If
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Operation() As Integer
+            Get
+                Return Me.OperationField
+            End Get
+            Set
+                If (Me.OperationField.Equals(value) <> true) Then
+                    Me.OperationField = value
+                    Me.RaisePropertyChanged("Operation")
+                End If
+            End Set
+        End Property
+    
+        <System.Runtime.Serialization.DataMemberAttribute()>  _
+        Public Property Success() As Boolean
+            Get
+                Return Me.SuccessField
+            End Get
+            Set
+                If (Me.SuccessField.Equals(value) <> true) Then
+                    Me.SuccessField = value
+                    Me.RaisePropertyChanged("Success")
+                End If
+            End Set
+        End Property
+    
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+    
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+    
     '''<summary>
     '''A strongly-typed helper for invoking web methods.
     '''</summary>

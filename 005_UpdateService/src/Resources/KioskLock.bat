@@ -1,0 +1,1 @@
+REM Locks the kiosk down for the resident.

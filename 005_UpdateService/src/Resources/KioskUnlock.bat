@@ -1,0 +1,1 @@
+REM Unlocks the kiosk for maintenance.

@@ -1,0 +1,1 @@
+' Restarts Internet Explorer, the kiosk's browser.

@@ -1,0 +1,1 @@
+REM Locks the kiosk down after an update.

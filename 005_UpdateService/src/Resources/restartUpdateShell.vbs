@@ -1,0 +1,1 @@
+' Restarts the update shell.
