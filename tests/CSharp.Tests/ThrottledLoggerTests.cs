@@ -49,6 +49,7 @@ namespace CSharp.Tests
         [Fact]
         public void LogThrottledWritesOneQueuedEntryATick()
         {
+            Application.DoEvents(); // Mono starts a WinForms timer only on a thread with a message queue.
             var logger = new ThrottledLogger(log, 300);
 
             logger.LogThrottled("one");
