@@ -8,7 +8,6 @@
 // --tablet makes GetTabletSettings answer that the kiosk is a tablet with sleep enabled.
 // --pulse sets the pulse settings of each pod check-in (default 1000,1110,6,2).
 using System;
-using System.Collections.Generic;
 using System.IO;
 using System.ServiceModel;
 using System.Threading;
@@ -37,13 +36,13 @@ namespace StandIn
             Thread.Sleep(Timeout.Infinite);
         }
 
-        private static List<ServiceHost> hosts;
+        private static bool started;
 
         /// <summary>Opens every stand-in server once; later calls do nothing.</summary>
         public static void Start()
         {
-            if (hosts != null) return;
-            hosts = new List<ServiceHost>();
+            if (started) return;
+            started = true;
             Open(typeof(SoftwareUpdateServer), typeof(ISoftwareUpdateService), new WSHttpBinding(SecurityMode.None), "http://localhost:24010/SoftwareUpdateService");
             Open(typeof(PodUpdateServer), typeof(PodMonitor.ServiceReference1.IPodUpdateService), new BasicHttpBinding(), "http://localhost:24011/PodUpdateService");
             Open(typeof(ResidentKioskServer), typeof(IResidentKioskServer), new BasicHttpBinding(), "http://localhost:24012/ResidentKiosk");
@@ -55,7 +54,6 @@ namespace StandIn
             var host = new ServiceHost(service);
             host.AddServiceEndpoint(contract, binding, address);
             host.Open();
-            hosts.Add(host);
         }
 
         public static void Print(string line)
