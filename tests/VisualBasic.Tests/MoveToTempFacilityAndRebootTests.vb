@@ -8,7 +8,7 @@ Public Class MoveToTempFacilityAndRebootTests
     ''' commands standing in stubs/bin, and returns what it printed.
     ''' </summary>
     Private Shared Function Run(ByVal kioskGuidLine As String) As String
-        StandInServers.Start()
+        StandIn.Program.Start()
         File.WriteAllLines("c:\install\config.ini", {"http://kiosk.test/lock.aspx", kioskGuidLine, "3", "1000"})
         If File.Exists("host.log") Then File.Delete("host.log")
         Dim program = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "001_MoveToTempFacilityAndReboot", "src", "bin", "Debug", "MoveToTempFacilityAndReboot.exe")

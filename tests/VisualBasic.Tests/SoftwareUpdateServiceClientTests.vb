@@ -12,7 +12,7 @@ Public Class SoftwareUpdateServiceClientTests
 
     <Fact>
     Public Sub BlockingCallsCarryTheUpdatePackageAndTheOperation()
-        StandInServers.Start()
+        StandIn.Program.Start()
         SoftwareUpdateServer.Package = New Byte() {1, 2, 3}
         SoftwareUpdateServer.TargetVersion = "2.0.0.0"
         Dim client = NewClient(StandInServers.UpdateServerUri)
@@ -28,7 +28,7 @@ Public Class SoftwareUpdateServiceClientTests
 
     <Fact>
     Public Sub AsyncFormRaisesItsCompletedEventWithTheResult()
-        StandInServers.Start()
+        StandIn.Program.Start()
         Dim client = NewClient(StandInServers.UpdateServerUri)
         Dim done As New ManualResetEvent(False)
         Dim result As wsRefurbishResponse = Nothing

@@ -16,7 +16,7 @@ Public Class UpdateServiceTests
     Private ReadOnly kiosk As String
 
     Public Sub New()
-        StandInServers.Start()
+        StandIn.Program.Start()
         SoftwareUpdateServer.Kiosks.Clear()
         SoftwareUpdateServer.TargetVersion = "1.0.0.1"
         ' The installed software whose version the service reports: here version 0.0.0.0.
