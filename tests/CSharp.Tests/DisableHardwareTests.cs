@@ -1,4 +1,3 @@
-using System.Diagnostics;
 using System.IO;
 using libDraneTia;
 using Xunit;
@@ -7,14 +6,13 @@ namespace CSharp.Tests
 {
     public class DisableHardwareTests
     {
-        private const string Runs = Drive.Install + "DisableDevice.runs";
+        // C:\install\DisableDevice.exe is the stand-in of stubs/bin: it writes its name and
+        // arguments to host.log in the run folder.
+        private const string HostLog = "host.log";
 
         public DisableHardwareTests()
         {
-            // DisableDevice.exe is an outside tool: a script of that name writes down its arguments.
-            File.WriteAllText(Drive.Install + "DisableDevice.exe", "#!/bin/sh\nfor a; do printf '[%s]' \"$a\"; done >> C:/install/DisableDevice.runs\necho >> C:/install/DisableDevice.runs\n");
-            Process.Start("chmod", "+x C:/install/DisableDevice.exe").WaitForExit();
-            Drive.Delete(Runs);
+            Drive.Delete(HostLog);
         }
 
         [Fact]
@@ -24,7 +22,7 @@ namespace CSharp.Tests
 
             DisableHardware.StopHardware(true);
 
-            Assert.Equal(new[] { "[False][Camera Sensor][ACPI][2]", "[False][Bosch Accelerometer]" }, File.ReadAllLines(Runs));
+            Assert.Equal(new[] { "DisableDevice False Camera Sensor ACPI 2", "DisableDevice False Bosch Accelerometer" }, File.ReadAllLines(HostLog));
         }
 
         [Fact]
@@ -34,7 +32,7 @@ namespace CSharp.Tests
 
             DisableHardware.StopHardware(false);
 
-            Assert.False(File.Exists(Runs));
+            Assert.False(File.Exists(HostLog));
         }
     }
 }
