@@ -47,6 +47,7 @@ namespace libDraneTia
 
                             if (File.Exists(fileName))
                                 deleteConfigWatch.WaitForChanged(WatcherChangeTypes.Deleted);
+                            deleteConfigWatch.Dispose();
                         }
                         else
                             fReturn = true;

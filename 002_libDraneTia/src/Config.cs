@@ -132,7 +132,7 @@ namespace libDraneTia
 
                 url = sb.ToString();
                 Guid.TryParse(data[1], out kioskGUID);
-                if (data.Length > 4)
+                if (data.Length > (int)ConfigFormat.FocusStep)
                 {
                     focusOverride = bool.Parse(data[(int)ConfigFormat.FocusOverride]);
                     focusStart = int.Parse(data[(int)ConfigFormat.FocusStart]);

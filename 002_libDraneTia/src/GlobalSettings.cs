@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Linq;
+using System.Text.RegularExpressions;
 using Newtonsoft.Json;
 
 namespace libDraneTia
@@ -98,16 +99,15 @@ namespace libDraneTia
                             MultipleAccessPointsEnabled = (bool)value.Value;
                             break;
                         case KioskSettings.MaxMemoryPercent:
-                            // The 60 here and the 800 in the MemoryThreshold case below are
-                            // overwritten by TryParse, so a value that does not parse stores 0
-                            // rather than the default.
+                            // A value that does not parse stores the default, 60 here and 800 in
+                            // the MemoryThreshold case below.
                             int MaxMemoryPercentI = 60;
-                            int.TryParse(value.Value.ToString(), out MaxMemoryPercentI);
+                            if (!int.TryParse(value.Value.ToString(), out MaxMemoryPercentI)) MaxMemoryPercentI = 60;
                             MaxMemoryPercent = MaxMemoryPercentI;
                             break;
                         case KioskSettings.MemoryThreshold:
                             int MemoryThresholdI = 800;
-                            int.TryParse(value.Value.ToString(), out MemoryThresholdI);
+                            if (!int.TryParse(value.Value.ToString(), out MemoryThresholdI)) MemoryThresholdI = 800;
                             MemoryThreshold = MemoryThresholdI;
                             break;
                         case KioskSettings.EnableMemoryRestarting:
@@ -154,15 +154,14 @@ namespace libDraneTia
             get 
             {
                 string tmp_DraneTiaPatent = "United States patents US 9106789B1, US 8498937B1, US 9311627B1, US 9858632B1, US 9742935B1.  Other patents pending.  All rights reserved.";
-                // A stored null has already been written to the file as an empty value, so after a
-                // reload this returns an empty string.
+                // A null set earlier is stored as an empty value, so this returns an empty string.
                 tmp_DraneTiaPatent = GetSetting(strDraneTiaPatent, tmp_DraneTiaPatent).Replace("[CRLF]", "\r\n");
                 return tmp_DraneTiaPatent;
             }
-            // Line breaks are stored as the literal marker [CRLF] so that the text fits on one
-            // line of the file. The getter turns the marker back into "\r\n". A null value is
-            // stored as is, and its line is written as "DraneTiaPatent::".
-            set { SetSetting(strDraneTiaPatent, value != null ? value.Replace("\r\n", "[CRLF]") : value); }
+            // Line breaks ("\r\n", "\n" or "\r") are stored as the literal marker [CRLF] so that
+            // the text fits on one line of the file. The getter turns the marker back into "\r\n".
+            // A null value is stored as an empty one, and its line is written as "DraneTiaPatent::".
+            set { SetSetting(strDraneTiaPatent, value != null ? Regex.Replace(value, "\r\n|\n|\r", "[CRLF]") : string.Empty); }
         }
 
 
@@ -437,6 +436,11 @@ namespace libDraneTia
         private static void SetSetting(string SettingsKey, string Value)
         {
             bool changed = false;
+            // As in GetSetting, the file is loaded first, so that saving keeps the other settings.
+            if (_Settings.Count == 0)
+            {
+                LoadSettings();
+            }
             if (_Settings.Keys.Contains(SettingsKey))
             {
                 // Writing a value equal to the stored one does not touch the file.

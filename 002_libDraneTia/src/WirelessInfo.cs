@@ -45,12 +45,12 @@ namespace libDraneTia
             }
             catch (Exception ex)
             {
-                return 0;
+                return -1;
             }
             
         }
 
-        public static event DebugStuff Stuff;
+        public static event DebugStuff Stuff = delegate { };
 
         public delegate void DebugStuff(string x);
 
@@ -118,6 +118,7 @@ namespace libDraneTia
                 }
                 foreach (WlanClient.WlanInterface wlanIface in client.Interfaces)
                 {
+                    if (wlanIface.InterfaceState != Wlan.WlanInterfaceState.Connected) continue;
                     Wlan.Dot11Ssid ssid = wlanIface.CurrentConnection.wlanAssociationAttributes.dot11Ssid;
                     return GetStringForSSID(ssid);
                 }
@@ -159,7 +160,7 @@ namespace libDraneTia
         }
         static string GetStringForSSID(Wlan.Dot11Ssid ssid)
         {
-            return Encoding.ASCII.GetString(ssid.SSID, 0, (int)ssid.SSIDLength);
+            return Encoding.UTF8.GetString(ssid.SSID, 0, (int)ssid.SSIDLength);
         }
 
         public static string getRouterMac()
@@ -249,7 +250,7 @@ namespace libDraneTia
             }
             catch (Exception ex)
             {
-
+                _log.Error(ex);
             }
         }
 
@@ -280,8 +281,8 @@ namespace libDraneTia
                     {
                         // network does not exist, ensure the profile is there
                         networkProfileXML = AccessPointCredential.GetProfileText(EncryptionType);
-                        networkProfileXML = Regex.Replace(networkProfileXML, "!!SSID!!", SSID);
-                        networkProfileXML = Regex.Replace(networkProfileXML, "!!PASSWORD!!", WebUtility.HtmlEncode(password));
+                        networkProfileXML = networkProfileXML.Replace("!!SSID!!", WebUtility.HtmlEncode(SSID));
+                        networkProfileXML = networkProfileXML.Replace("!!PASSWORD!!", WebUtility.HtmlEncode(password));
                     }
                     
                     Stuff("Connecting to Wifi Setting Profile");
@@ -320,8 +321,8 @@ namespace libDraneTia
                     {
                         // network does not exist, ensure the profile is there
                         networkProfileXML = AccessPointCredential.GetProfileText(EncryptionType);
-                        networkProfileXML = Regex.Replace(networkProfileXML, "!!SSID!!", SSID);
-                        networkProfileXML = Regex.Replace(networkProfileXML, "!!PASSWORD!!", WebUtility.HtmlEncode(password));
+                        networkProfileXML = networkProfileXML.Replace("!!SSID!!", WebUtility.HtmlEncode(SSID));
+                        networkProfileXML = networkProfileXML.Replace("!!PASSWORD!!", WebUtility.HtmlEncode(password));
                     }
 
                     wlanIface.SetProfile(Wlan.WlanProfileFlags.AllUser, networkProfileXML, true);
@@ -330,7 +331,7 @@ namespace libDraneTia
             }
             catch (Exception ex)
             {
-
+                throw;
             }
         }
 
@@ -387,7 +388,7 @@ namespace libDraneTia
             }
             catch (Exception ex)
             {
-
+                _log.Error(ex);
             }
         }
 
@@ -441,6 +442,11 @@ namespace libDraneTia
                     DateTime startDate = DateTime.Now;
                     data = webClient.UploadData(uploadTestUrl, new byte[200 * 1024]);
                     TimeSpan duration = DateTime.Now - startDate;
+
+                    if (duration.TotalSeconds == 0)
+                    {
+                        throw new Exception(string.Format("Upload duration time is {0} seconds", duration.TotalSeconds));
+                    }
 
                     if (Encoding.ASCII.GetString(data).StartsWith("SUCCESS"))
                     {

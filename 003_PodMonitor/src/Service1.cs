@@ -198,6 +198,7 @@ namespace PodMonitor
             }
             catch (Exception exGeneral)
             {
+                _log.Error("Problem stopping the hardware.", exGeneral);
             }
         }
 
@@ -216,6 +217,8 @@ namespace PodMonitor
 
                 var success = false;
                 var tries = 0;
+                // OnStart creates the client only after this method, so the notification needs its own.
+                wsResidentKioskClient = new libDraneTia.ResidentKioskSvc.ResidentKioskClient();
                 // This makes up to 10 attempts, 10 s apart, so it can hold OnStart for about 100
                 // s.
                 do
@@ -276,15 +279,16 @@ namespace PodMonitor
                         _log.Info(line);
                         if (line.ToLower().Contains("recoveryenabled") && !line.ToLower().Contains("no"))
                         {
-                            RunCMDCommand(bcdedit + " /set {default} recoveryenabled no");
+                            RunCMDCommand(bcdedit + " /set {default} recoveryenabled no").Dispose();
                             reboot = true;
                         }
                         if (line.ToLower().Contains("bootstatuspolicy") && !line.ToLower().Contains("ignoreallfailures"))
                         {
-                            RunCMDCommand(bcdedit + " /set {default} bootstatuspolicy ignoreallfailures");
+                            RunCMDCommand(bcdedit + " /set {default} bootstatuspolicy ignoreallfailures").Dispose();
                             reboot = true;
                         }
                     }
+                    p.Dispose();
 
                     if (reboot)
                     {
@@ -314,7 +318,7 @@ namespace PodMonitor
 
             foreach (var task in tasks)
             {
-                RunCMDCommand(task);
+                RunCMDCommand(task).Dispose();
             }
         }
 
@@ -331,7 +335,7 @@ namespace PodMonitor
 
             foreach (var task in tasks)
             {
-                RunCMDCommand(task);
+                RunCMDCommand(task).Dispose();
             }
         }
 
@@ -341,11 +345,12 @@ namespace PodMonitor
             ProcessStartInfo startInfo = new ProcessStartInfo();
             startInfo.WindowStyle = ProcessWindowStyle.Hidden;
             startInfo.FileName = "cmd.exe";
-            // The command starts without waiting, so the commands in EnableIE and DisableIE may
-            // overlap.
+            // Each command ends before the next one starts, so the commands in EnableIE and
+            // DisableIE run in their order.
             startInfo.Arguments = "/c " + command;
             p.StartInfo = startInfo;
             p.Start();
+            p.WaitForExit();
 
             return p;
         }
@@ -396,6 +401,8 @@ namespace PodMonitor
             var collection = context.Get();
             // First() throws if WMI returns no Win32_ComputerSystem instance. Callers catch this.
             var loggedInUser = (string)collection.Cast<ManagementBaseObject>().First()["Username"];
+            collection.Dispose();
+            context.Dispose();
             return loggedInUser;
         }
 
@@ -449,6 +456,8 @@ namespace PodMonitor
         private void StartPodShellLoadedTimer()
         {
             int shellLoadTimeOutMilliseconds = 60 * 1000; //60 seconds from the request to wait until the shell is loaded
+            // A repeated request restarts the wait, so only one timer uses the field.
+            timPodShellLoaded?.Dispose();
             timPodShellLoaded = new System.Threading.Timer(
                 new TimerCallback(timPodShellLoaded_Tick),
                 null,

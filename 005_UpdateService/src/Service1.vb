@@ -182,6 +182,10 @@ Public Class Service1
 
         Catch ex As Exception
             _log.Error(ex.Message & vbCrLf & ex.StackTrace)
+            ' The next tick tries again with a new host and one handler.
+            RemoveHandler scvUpdateService.ForceUpdate, AddressOf ForcedUpdate
+            If WCFServiceHost IsNot Nothing Then WCFServiceHost.Abort()
+            timWCFServiceTimer.Start()
         End Try
     End Sub
 
@@ -278,6 +282,8 @@ Public Class Service1
                                                                     Throw New Exception("Update Failed MD5 checksum.")
                                                                 End If
                                                             Next
+                                                        Else
+                                                            Throw New Exception("Update Failed MD5 checksum.")
                                                         End If
                                                     End Using
                                                 Next
@@ -421,6 +427,7 @@ Public Class Service1
                 Catch ex As Exception
                     _log.Error("Error checking failed attempts", ex)
                 End Try
+                If SoftwareUpdateService IsNot Nothing Then SoftwareUpdateService.Abort()
                 ProcessingTask = False
             End Try
 
@@ -607,6 +614,8 @@ Public Class Service1
             Dim query = New System.Management.ManagementObjectSearcher("SELECT UserName FROM Win32_ComputerSystem")
             Dim queryCollection = query.Get()
             Username = CStr(queryCollection.Cast(Of System.Management.ManagementBaseObject).First()("Username"))
+            queryCollection.Dispose()
+            query.Dispose()
         Catch ex As Exception
             _log.Error("Error checking if a user is logged in.", ex)
         End Try

@@ -127,7 +127,7 @@ Public Class DeviceProperties
     ) As Boolean
     End Function
 
-    <System.Runtime.InteropServices.DllImport("setupapi.dll")> _
+    <System.Runtime.InteropServices.DllImport("setupapi.dll", SetLastError:=True)> _
     Public Shared Function SetupDiSetClassInstallParams(ByVal deviceInfoSet As IntPtr, _
                                                     ByRef deviceInfoData As SP_DEVINFO_DATA, _
                                                     ByRef classInstallParams As SP_PROPCHANGE_PARAMS, _
@@ -344,7 +344,7 @@ Public Class DeviceProperties
         Dim [error] As Integer
 
         If lasterror = -1 Then
-            Marshal.GetLastWin32Error()
+            [error] = Marshal.GetLastWin32Error()
         Else
             [error] = lasterror
         End If

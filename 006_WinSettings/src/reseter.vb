@@ -323,16 +323,17 @@ Module Reseter
                                             Using results = viOrptimusCsoundDriver.Get()
                                                 ' Only the first matching driver is checked.
                                                 If results.Count > 0 Then
+                                                    Dim driver = results.Cast(Of Management.ManagementBaseObject)().First()
 
-                                                    _Log.Info("Version " & results(0)("DriverVersion").ToString & " Intel SST Audio Device (WDM) of  found.")
+                                                    _Log.Info("Version " & driver("DriverVersion").ToString & " Intel SST Audio Device (WDM) of  found.")
 
                                                     ' Exact string match. Any other version, higher or
                                                     ' lower, runs the lock script and requests a reboot.
-                                                    If results(0)("DriverVersion").ToString = "604.10135.7777.2109" Then
-                                                        _Log.Info("Intel SST Audio Device (WDM) is the correct version : " & results(0)("DriverVersion").ToString)
+                                                    If driver("DriverVersion").ToString = "604.10135.7777.2109" Then
+                                                        _Log.Info("Intel SST Audio Device (WDM) is the correct version : " & driver("DriverVersion").ToString)
                                                     Else
 
-                                                        _Log.Info("Intel SST Audio Device (WDM) expecting version 604.10135.7777.2109 found version : " & results(0)("DriverVersion").ToString & ".")
+                                                        _Log.Info("Intel SST Audio Device (WDM) expecting version 604.10135.7777.2109 found version : " & driver("DriverVersion").ToString & ".")
 
                                                         _Log.Info("Running kiosklock.")
                                                         Dim workingFolder As String = "c:\install\"

@@ -55,7 +55,34 @@ namespace CSharp.Tests
 
             Assert.False(GlobalSettings.RestrictKeyboard);
             Assert.Equal(35, GlobalSettings.MicVolume);
-            Assert.Equal(0, GlobalSettings.MemoryThreshold);
+            Assert.Equal(800, GlobalSettings.MemoryThreshold);
+        }
+
+        [Fact]
+        public void ASetterBeforeAnyReadKeepsTheStoredSettings()
+        {
+            File.WriteAllLines(SettingsFile, new[] { "DeviceVolume::5" });
+            Restart();
+
+            GlobalSettings.MicVolume = 7;
+
+            Assert.Equal(new[] { "DeviceVolume::5", "MicVolume::7" }, File.ReadAllLines(SettingsFile));
+        }
+
+        [Fact]
+        public void DraneTiaPatentTakesANullAndBareNewlines()
+        {
+            Restart();
+            GlobalSettings.DeviceVolume = 42;
+
+            GlobalSettings.DraneTiaPatent = null;
+            Assert.Equal(string.Empty, GlobalSettings.DraneTiaPatent);
+
+            GlobalSettings.DraneTiaPatent = "line one\nline two";
+            Restart();
+
+            Assert.Equal("line one\r\nline two", GlobalSettings.DraneTiaPatent);
+            Assert.Equal(42, GlobalSettings.DeviceVolume);
         }
 
         [Fact]

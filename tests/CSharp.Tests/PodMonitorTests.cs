@@ -148,6 +148,19 @@ namespace CSharp.Tests
         }
 
         [Fact]
+        public void ARepeatedShellLoadedRestartsTheOneShellLoadTimer()
+        {
+            shell.ShellLoaded();
+            var first = Field<System.Threading.Timer>(service, "timPodShellLoaded");
+            shell.ShellLoaded();
+            var second = Field<System.Threading.Timer>(service, "timPodShellLoaded");
+            shell.ShellBrowserLoaded();
+            second.Dispose();
+
+            Assert.Throws<ObjectDisposedException>(() => first.Change(Timeout.Infinite, Timeout.Infinite));
+        }
+
+        [Fact]
         public void KeepAliveRebootsWhenTheShellRunsWithoutCheckingIn()
         {
             Process.Start("cp", "/bin/sleep DraneTia").WaitForExit();

@@ -16,7 +16,6 @@ namespace CSharp.Tests
 
         public WirelessInfoTests()
         {
-            WirelessInfo.Stuff += text => { };
             WlanClient.Adapters.Clear();
             WlanClient.Adapters.Add(adapter);
             adapter.InRange.Add(new WlanClient.Network { Ssid = "Pod-5G", SignalQuality = 80, Channel = 36, Bssid = PhysicalAddress.Parse("00-11-22-33-44-55") });
