@@ -176,12 +176,12 @@ Module Reseter
                                                 _Log.Info(DeviceProperties.DisableDevice("ACPI\OVTI2680\2", DeviceProperties.Mode.ByInstanceId, False))
 
                                                 'Disable one Camera
-                                                Dim moAcelerometers As New Management.ManagementObjectSearcher("SELECT * FROM Win32_PnPEntity where description like 'Camera Sensor Unicam%'")
+                                                Dim moCameras As New Management.ManagementObjectSearcher("SELECT * FROM Win32_PnPEntity where description like 'Camera Sensor Unicam%'")
                                                 ' Gives the cameras time to start before their
                                                 ' status is read. The query only runs when Get is
                                                 ' called in the loop, after this pause.
                                                 System.Threading.Thread.Sleep(5000)
-                                                For Each aItem As Management.ManagementBaseObject In moAcelerometers.Get
+                                                For Each aItem As Management.ManagementBaseObject In moCameras.Get
                                                     sPnPDeviceID = aItem.Item("PNPDeviceID").ToString
                                                     sConfigManagerErrorCode = aItem.Item("ConfigManagerErrorCode").ToString
                                                     _Log.Info("PNPDeviceID: " & sPnPDeviceID)
@@ -318,9 +318,9 @@ Module Reseter
                                     Try
                                         _Log.Info("Checking the audio driver for the iView Optimus-C series")
 
-                                        Using viOrptimusCsoundDriver As New Management.ManagementObjectSearcher("Select * from Win32_PnPSignedDriver where DeviceName = 'Intel SST Audio Device (WDM)'")
+                                        Using viOptimusCsoundDriver As New Management.ManagementObjectSearcher("Select * from Win32_PnPSignedDriver where DeviceName = 'Intel SST Audio Device (WDM)'")
 
-                                            Using results = viOrptimusCsoundDriver.Get()
+                                            Using results = viOptimusCsoundDriver.Get()
                                                 ' Only the first matching driver is checked.
                                                 If results.Count > 0 Then
                                                     Dim driver = results.Cast(Of Management.ManagementBaseObject)().First()
