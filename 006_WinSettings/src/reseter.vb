@@ -55,8 +55,6 @@ Module Reseter
 
 
         Try
-            Dim sProgramFold As String = My.Application.Info.DirectoryPath
-
             Dim sSystemMan As String = String.Empty
             Dim sModel As String = String.Empty
             Dim SystemType As String = String.Empty
