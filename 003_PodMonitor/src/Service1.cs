@@ -88,14 +88,12 @@ namespace PodMonitor
             // The message goes to the session of the first KioskBackScreen process. If none is
             // running, indexing [0] throws, and the keep-alive caller catches it.
             int WTS_CURRENT_SESSION = Process.GetProcessesByName("KioskBackScreen")[0].SessionId;
-            bool result = false;
             int length = title.Length;
             int length2 = msg.Length;
             int response = 0;
             // Style 0 is a plain OK box. With bWait true, the call blocks for up to the 60 s
             // timeout before the caller goes on to reboot.
-            result = Service1.WTSSendMessage(WTS_CURRENT_SERVER_HANDLE, WTS_CURRENT_SESSION, title, length, msg, length2, 0, 60, out response, true);
-            int test = Marshal.GetLastWin32Error();
+            Service1.WTSSendMessage(WTS_CURRENT_SERVER_HANDLE, WTS_CURRENT_SESSION, title, length, msg, length2, 0, 60, out response, true);
         }
 
         #region User32
