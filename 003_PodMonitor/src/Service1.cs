@@ -223,7 +223,7 @@ namespace PodMonitor
                 {
                     try
                     {
-                        wsResidentKioskClient.CreateAdminNotification(new Guid("00000000-0000-0000-0000-000000000000"), libDraneTia.ResidentKioskSvc.AdminNotificationNotificationTypes.TabletIssue, libDraneTia.Config.ConfigFile.KioskGUID, msg);
+                        wsResidentKioskClient.CreateAdminNotification(Guid.Empty, libDraneTia.ResidentKioskSvc.AdminNotificationNotificationTypes.TabletIssue, libDraneTia.Config.ConfigFile.KioskGUID, msg);
                         success = true;
                     }
                     catch (Exception e)
@@ -763,7 +763,7 @@ namespace PodMonitor
                 this.guid = config.KioskGUID.ToString();
 
                 //Once I have the guid, I dont need to keep checking it.
-                timWaitTimer.Change(-1, -1);
+                timWaitTimer.Change(Timeout.Infinite, Timeout.Infinite);
 
                 // The monitor starts immediately and then repeats every 60 s.
                 timPodMonitor.Change(0, 60000);
