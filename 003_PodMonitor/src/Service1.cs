@@ -96,7 +96,7 @@ namespace PodMonitor
             Service1.WTSSendMessage(WTS_CURRENT_SERVER_HANDLE, WTS_CURRENT_SESSION, title, length, msg, length2, 0, 60, out response, true);
         }
 
-        #region User32
+        #region wtsapi32
 
         [DllImport("wtsapi32.dll", SetLastError = true)]
         public static extern bool WTSSendMessage(
@@ -111,9 +111,9 @@ namespace PodMonitor
         [MarshalAs(UnmanagedType.U4)] out int pResponse,
         bool bWait);
 
-        #endregion User32
+        #endregion wtsapi32
 
-        #endregion Static Methods
+        #endregion Static
 
         private System.ServiceModel.ServiceHost WCFServiceHost = null;
         private PodMonitorWCF WCFService = new PodMonitorWCF();
@@ -464,7 +464,7 @@ namespace PodMonitor
                 );
         }
 
-        #endregion Service Initialization
+        #endregion Unmanaged code access methods
 
         #endregion
 
@@ -1001,7 +1001,7 @@ namespace PodMonitor
             return audioFoundInRegistry;
         }
 
-        #endregion Methoods to change registery to set audio boots
+        #endregion Audio Boost
         #region Temperature Functions
 
         //Get Temperature
