@@ -29,7 +29,7 @@ namespace PodMonitor
 
         #region Timer Tick Definitions
         const int FIVE_MINUTES = 300000; //60 * 5 * 1000;
-        const int TWENTY_SENCONDS = 20000;
+        const int TWENTY_SECONDS = 20000;
         const int TEN_SECONDS = 10000; //1 * 10 * 1000
         const int FIVE_SECONDS = 5000;
         #endregion Timer Tick Definitions
@@ -87,13 +87,13 @@ namespace PodMonitor
             IntPtr WTS_CURRENT_SERVER_HANDLE = IntPtr.Zero;
             // The message goes to the session of the first KioskBackScreen process. If none is
             // running, indexing [0] throws, and the keep-alive caller catches it.
-            int WTS_CURRENT_SESSION = Process.GetProcessesByName("KioskBackScreen")[0].SessionId;
+            int sessionId = Process.GetProcessesByName("KioskBackScreen")[0].SessionId;
             int length = title.Length;
             int length2 = msg.Length;
             int response = 0;
             // Style 0 is a plain OK box. With bWait true, the call blocks for up to the 60 s
             // timeout before the caller goes on to reboot.
-            Service1.WTSSendMessage(WTS_CURRENT_SERVER_HANDLE, WTS_CURRENT_SESSION, title, length, msg, length2, 0, 60, out response, true);
+            Service1.WTSSendMessage(WTS_CURRENT_SERVER_HANDLE, sessionId, title, length, msg, length2, 0, 60, out response, true);
         }
 
         #region wtsapi32
@@ -945,13 +945,13 @@ namespace PodMonitor
                     // stays well formed.
                     string select = "select * from Win32_PnPEntity where DeviceID like '%" + id.Replace("\\", "\\\\").Replace("'", "\\'") + "%'";
                     var searcher = new ManagementObjectSearcher(select);
-                    foreach (ManagementObject pnpStuff in searcher.Get())
+                    foreach (ManagementObject pnpEntity in searcher.Get())
                     {
                         try
                         {
-                            string guid = (string)pnpStuff["ClassGuid"];
+                            string guid = (string)pnpEntity["ClassGuid"];
 
-                            string[] entity = (string[])pnpStuff["HardwareID"];
+                            string[] hardwareIds = (string[])pnpEntity["HardwareID"];
                             string subCode = string.Empty;
 
                             // Instance subkeys 0000 through 0010 are probed (0x0B = 11 keys). A
@@ -970,7 +970,7 @@ namespace PodMonitor
 
                                 // MatchingDeviceId is compared case-insensitively against every
                                 // HardwareID of the entity.
-                                if (entity.Contains(rawValue.ToString(), StringComparer.CurrentCultureIgnoreCase))
+                                if (hardwareIds.Contains(rawValue.ToString(), StringComparer.CurrentCultureIgnoreCase))
 
                                 {//extract the last 4 digits of the matching device id
                                     subCode = j.ToString().PadLeft(4, '0');
