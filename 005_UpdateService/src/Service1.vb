@@ -19,7 +19,7 @@ Public Class Service1
 
     Public _log As ILog
 
-    Private scvUpdateService As New UpdateServiceWCF
+    Private svcUpdateService As New UpdateServiceWCF
 
     Private Const KioskTempPath As String = "C:\install\temp"
 
@@ -173,17 +173,17 @@ Public Class Service1
         Try
             timWCFServiceTimer.Stop()
             Dim ServiceUri As Uri = New Uri(ConfigurationManager.AppSettings("ThisServiceURI"))
-            WCFServiceHost = New ServiceHost(scvUpdateService, ServiceUri)
+            WCFServiceHost = New ServiceHost(svcUpdateService, ServiceUri)
             Dim BehaviorAttribute As ServiceBehaviorAttribute = WCFServiceHost.Description.Behaviors.Find(Of ServiceBehaviorAttribute)()
             BehaviorAttribute.InstanceContextMode = InstanceContextMode.Single
             WCFServiceHost.AddServiceEndpoint(GetType(IUpdateServiceWCF).FullName, New BasicHttpBinding(), "UpdateService")
-            AddHandler scvUpdateService.ForceUpdate, AddressOf ForcedUpdate
+            AddHandler svcUpdateService.ForceUpdate, AddressOf ForcedUpdate
             WCFServiceHost.Open()
 
         Catch ex As Exception
             _log.Error(ex.Message & vbCrLf & ex.StackTrace)
             ' The next tick tries again with a new host and one handler.
-            RemoveHandler scvUpdateService.ForceUpdate, AddressOf ForcedUpdate
+            RemoveHandler svcUpdateService.ForceUpdate, AddressOf ForcedUpdate
             If WCFServiceHost IsNot Nothing Then WCFServiceHost.Abort()
             timWCFServiceTimer.Start()
         End Try
@@ -527,7 +527,7 @@ Public Class Service1
     Const WM_SYSCOMMAND As Integer = &H112
     Const MONITOR_ON As Integer = -1
     Const MONITOR_OFF As Integer = 2
-    Const MONITOR_STANBY As Integer = 1
+    Const MONITOR_STANDBY As Integer = 1
     Public Sub TurnOffMonitors()
         Try
             SendMessage(HWND_BROADCAST, WM_SYSCOMMAND, SC_MONITORPOWER, MONITOR_OFF)
