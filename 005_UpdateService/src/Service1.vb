@@ -626,13 +626,13 @@ Public Class Service1
 
     Private Sub timRepairFiles_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles timRepairFiles.Elapsed
         _log.Info("Checking files for repair.")
-        Dim KioskText As String = "C:\install\"
-        Dim KioskLockPath As String = KioskText & "KioskLock.bat"
-        Dim KioskUnlockPath As String = KioskText & "KioskUnlock.bat"
-        Dim restartIE As String = KioskText & "RestartIE.vbs"
-        Dim restartUpdateShell As String = KioskText & "restartUpdateShell.vbs"
-        Dim UpdateLock As String = KioskText & "UpdateLock.bat"
-        Dim UpdateUnlock As String = KioskText & "UpdateUnlock.bat"
+        Dim InstallFolder As String = "C:\install\"
+        Dim KioskLockPath As String = InstallFolder & "KioskLock.bat"
+        Dim KioskUnlockPath As String = InstallFolder & "KioskUnlock.bat"
+        Dim restartIE As String = InstallFolder & "RestartIE.vbs"
+        Dim restartUpdateShell As String = InstallFolder & "restartUpdateShell.vbs"
+        Dim UpdateLock As String = InstallFolder & "UpdateLock.bat"
+        Dim UpdateUnlock As String = InstallFolder & "UpdateUnlock.bat"
 
         Try
 
