@@ -92,9 +92,7 @@ Public Class Service1
         Try
             SetSecurityProtocol()
 
-            Dim sType As SoftwareType = Configuration.Type
-
-            Select Case sType
+            Select Case Configuration.Type
                 Case SoftwareType.Kiosk
                     Try
                         _log.Info("Checking/Changing Devices and Services on system.")
@@ -210,10 +208,8 @@ Public Class Service1
 
             Try
                 SoftwareUpdateService = New SoftwareUpdateService.SoftwareUpdateServiceClient("WSHttpBinding_ISoftwareUpdateService")
-                Dim CheckUpdateResponse As New SoftwareUpdateService.wsUpdateResponse
-                Dim GetOperationResponse As New SoftwareUpdateService.wsUpdateGetOperationResponse
-                OperationCompleteResponse = New SoftwareUpdateService.wsUpdateOperationCompleteReponse
-                Dim VerifyResponse As New SoftwareUpdateService.wsUpdateVerificationReponse
+                Dim CheckUpdateResponse As SoftwareUpdateService.wsUpdateResponse
+                Dim GetOperationResponse As SoftwareUpdateService.wsUpdateGetOperationResponse
                 Dim FilePath As String = ""
                 Dim FullPath As String = ""
                 SoftwareUpdateService.UpdateCurrentVersion("YOUR_SECURITY_TOKEN", Me.Configuration.Type, Me.Identifier, Me.FileVersion)
@@ -551,10 +547,8 @@ Public Class Service1
             Dim p As Process
             p = Process.Start(psi)
             p.WaitForExit()   'Without this effect is not allways visible (?!)
-            Dim ExitCode As Integer
-            ExitCode = p.ExitCode
 
-            If ExitCode = 1 Then
+            If p.ExitCode = 1 Then
                 _log.Info("Error turning off display")
             End If
 
@@ -599,8 +593,7 @@ Public Class Service1
 
     Private Sub timTabletCheck_tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timTabletCheck.Elapsed
         Dim SoftwareUpdateService As New SoftwareUpdateService.SoftwareUpdateServiceClient("WSHttpBinding_ISoftwareUpdateService")
-        Dim TabletSettings As New SoftwareUpdateService.wsUpdateTabletSettings
-        TabletSettings = SoftwareUpdateService.GetTabletSettings("YOUR_SECURITY_TOKEN", Me.Configuration.Type, Me.Identifier)
+        Dim TabletSettings As SoftwareUpdateService.wsUpdateTabletSettings = SoftwareUpdateService.GetTabletSettings("YOUR_SECURITY_TOKEN", Me.Configuration.Type, Me.Identifier)
         If TabletSettings.IsTablet Then
             IsTablet = True
             SleepEnabled = TabletSettings.facSleepEnabled And TabletSettings.tabSleepEnabled
