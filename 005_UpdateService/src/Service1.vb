@@ -35,7 +35,7 @@ Public Class Service1
     Private WithEvents timWCFServiceTimer As New System.Timers.Timer(TenSeconds)
     Private WithEvents timForcedUpdate As New System.Timers.Timer(1000)
     Private WithEvents timRepairFiles As New System.Timers.Timer(60000)
-    Private WithEvents timCheckForExplorer As New System.Timers.Timer(30000)
+    Private WithEvents timCheckForExplorer As New System.Timers.Timer(ThirtySeconds)
     Private Configuration As Config
     Private FileVersion As String
     Private Identifier As String
