@@ -74,8 +74,6 @@ Public Class Service1
         End Set
     End Property
 
-#Enable Warning BC42107 ' Functions without a 'Return' statement will return the default value for the type.
-
 #End Region
 
 #Region " Windows Service Methods "
