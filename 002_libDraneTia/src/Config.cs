@@ -131,7 +131,7 @@ namespace libDraneTia
                 sb.Append(data[(int)ConfigFormat.KioskGuid]);
 
                 url = sb.ToString();
-                Guid.TryParse(data[1], out kioskGUID);
+                Guid.TryParse(data[(int)ConfigFormat.KioskGuid], out kioskGUID);
                 if (data.Length > (int)ConfigFormat.FocusStep)
                 {
                     focusOverride = bool.Parse(data[(int)ConfigFormat.FocusOverride]);
