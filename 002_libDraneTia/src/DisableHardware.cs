@@ -150,9 +150,8 @@ namespace libDraneTia
 								// Waits for each device change to finish before the next, so the
 								// lines are applied one at a time in file order.
 								process.WaitForExit();
-								var exitCode = process.ExitCode;
 								
-								if (exitCode == 0)
+								if (process.ExitCode == 0)
 								{
 									_log.Info("Disable Device ran successfully: " + processStartInfo.FileName + " " + processStartInfo.Arguments);
 								}

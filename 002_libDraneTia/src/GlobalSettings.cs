@@ -91,8 +91,7 @@ namespace libDraneTia
                             // clearing them.
                             if (!string.IsNullOrEmpty(value.Value.ToString()))
                             {
-                                List<AccessPointCredential> newCredentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(value.Value.ToString()));
-                                AccessPointCredentials = newCredentials;
+                                AccessPointCredentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(value.Value.ToString()));
                             }
                             break;
                         case KioskSettings.MultipleAccessPointsEnabled:
@@ -155,8 +154,7 @@ namespace libDraneTia
             {
                 string tmp_DraneTiaPatent = "United States patents US 9106789B1, US 8498937B1, US 9311627B1, US 9858632B1, US 9742935B1.  Other patents pending.  All rights reserved.";
                 // A null set earlier is stored as an empty value, so this returns an empty string.
-                tmp_DraneTiaPatent = GetSetting(strDraneTiaPatent, tmp_DraneTiaPatent).Replace("[CRLF]", "\r\n");
-                return tmp_DraneTiaPatent;
+                return GetSetting(strDraneTiaPatent, tmp_DraneTiaPatent).Replace("[CRLF]", "\r\n");
             }
             // Line breaks ("\r\n", "\n" or "\r") are stored as the literal marker [CRLF] so that
             // the text fits on one line of the file. The getter turns the marker back into "\r\n".
@@ -219,10 +217,9 @@ namespace libDraneTia
         {
             get 
             {
-                List<AccessPointCredential> tmp_AllowedCredentials = new List<AccessPointCredential>();
                 // An empty stored value goes to DecryptTripleDES. A null result from deserialising
                 // becomes an empty list, so callers never get null.
-                tmp_AllowedCredentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(GetSetting(strAccessPointCredentials, string.Empty)));
+                List<AccessPointCredential> tmp_AllowedCredentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(GetSetting(strAccessPointCredentials, string.Empty)));
                 if (tmp_AllowedCredentials == null)
                 {
                     tmp_AllowedCredentials = new List<AccessPointCredential>();

@@ -29,8 +29,7 @@ namespace libDraneTia
 
         private static void ThreadClick(object point)
         {
-            Point r = (Point)point;
-            MouseClick(r);
+            MouseClick((Point)point);
         }
 
         private static void MouseClick(Point p)

@@ -187,8 +187,7 @@ namespace libDraneTia {
 
             public int GetHashCode(LogInfo log) {
                 // A null log text throws here; LogUnique catches it and logs nothing.
-                var test = log.Log;
-                return test.GetHashCode();
+                return log.Log.GetHashCode();
             }
 
             #endregion
