@@ -424,7 +424,7 @@ namespace libDraneTia
                 }
                 
             }
-            return target.ToString();
+            return target;
         }
 
         public static string getUploadSpeed(string uploadTestUrl)
