@@ -34,7 +34,7 @@ namespace libDraneTia
         /// <returns>The encrypted text.</returns>
         public static string EncryptTripleDes(string value)
         {
-            string encrytedData = string.Empty;
+            string encryptedData = string.Empty;
 
             if (!string.IsNullOrEmpty(value))
             {
@@ -50,9 +50,9 @@ namespace libDraneTia
                 cryptoStream.FlushFinalBlock();
                 output.Flush();
 
-                encrytedData = Convert.ToBase64String(output.GetBuffer(), 0, (int)output.Length);
+                encryptedData = Convert.ToBase64String(output.GetBuffer(), 0, (int)output.Length);
             }
-            return encrytedData;
+            return encryptedData;
         }
 
         /// <summary>

@@ -118,24 +118,24 @@ namespace libDraneTia
 					{
 						// Each line is either "a|b|c" or "a"; every field is quoted before being
 						// passed to the tool.
-						var lines = line.Split(delimiter);
+						var fields = line.Split(delimiter);
 						
-						if (lines.Length > 0)
+						if (fields.Length > 0)
 						{
 							var arguments = string.Empty;
 							
 							// A line with two fields or more than three leaves arguments empty,
 							// and the tool is still run with no arguments.
-							if (lines.Length == 3)
+							if (fields.Length == 3)
 							{
 								// The bool becomes "True" or "False", so a line "x|y|z" with
 								// enable true gives: True "x" "y" "z".
-								arguments = enable + " \"" + lines[0] + "\" \"" + lines[1] + "\" \"" + lines[2] + "\"";
+								arguments = enable + " \"" + fields[0] + "\" \"" + fields[1] + "\" \"" + fields[2] + "\"";
 							}
 							
-							if (lines.Length == 1)
+							if (fields.Length == 1)
 							{
-								arguments = enable + " \"" + lines[0] + "\"";
+								arguments = enable + " \"" + fields[0] + "\"";
 							}
 							
 							processStartInfo.Arguments = arguments;

@@ -124,9 +124,9 @@ namespace libDraneTia
                             DraneTiaPatent = (string)value.Value;
                             break;
                         case KioskSettings.MicBoostLvl:
-                            int micboosted = 0;
-                            int.TryParse(value.Value.ToString(), out micboosted);
-                            MicBoostLvl = micboosted;
+                            int micBoostLvl = 0;
+                            int.TryParse(value.Value.ToString(), out micBoostLvl);
+                            MicBoostLvl = micBoostLvl;
                             break;
                     }
                 }
@@ -152,9 +152,9 @@ namespace libDraneTia
         {
             get 
             {
-                string tmp_DraneTiaPatent = "United States patents US 9106789B1, US 8498937B1, US 9311627B1, US 9858632B1, US 9742935B1.  Other patents pending.  All rights reserved.";
+                string defaultPatent = "United States patents US 9106789B1, US 8498937B1, US 9311627B1, US 9858632B1, US 9742935B1.  Other patents pending.  All rights reserved.";
                 // A null set earlier is stored as an empty value, so this returns an empty string.
-                return GetSetting(strDraneTiaPatent, tmp_DraneTiaPatent).Replace("[CRLF]", "\r\n");
+                return GetSetting(strDraneTiaPatent, defaultPatent).Replace("[CRLF]", "\r\n");
             }
             // Line breaks ("\r\n", "\n" or "\r") are stored as the literal marker [CRLF] so that
             // the text fits on one line of the file. The getter turns the marker back into "\r\n".
@@ -219,12 +219,12 @@ namespace libDraneTia
             {
                 // An empty stored value goes to DecryptTripleDES. A null result from deserialising
                 // becomes an empty list, so callers never get null.
-                List<AccessPointCredential> tmp_AllowedCredentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(GetSetting(strAccessPointCredentials, string.Empty)));
-                if (tmp_AllowedCredentials == null)
+                List<AccessPointCredential> credentials = JsonConvert.DeserializeObject<List<AccessPointCredential>>(Crypto.DecryptTripleDES(GetSetting(strAccessPointCredentials, string.Empty)));
+                if (credentials == null)
                 {
-                    tmp_AllowedCredentials = new List<AccessPointCredential>();
+                    credentials = new List<AccessPointCredential>();
                 }
-                return tmp_AllowedCredentials;
+                return credentials;
             }
             // The list is serialised to JSON and then encrypted. Its counterpart is
             // DecryptTripleDES in the getter and in LoadSettingsFromDictionary.
@@ -239,9 +239,9 @@ namespace libDraneTia
         {
             get
             {
-                List<string> tmp_AllowedSSIDs = new List<string>();
-                foreach (AccessPointCredential cred in AccessPointCredentials) { tmp_AllowedSSIDs.Add(cred.SSID); }
-                return tmp_AllowedSSIDs;
+                List<string> ssids = new List<string>();
+                foreach (AccessPointCredential cred in AccessPointCredentials) { ssids.Add(cred.SSID); }
+                return ssids;
             }
             // The setter ignores the value. The SSIDs are always derived from
             // AccessPointCredentials.
